@@ -13,6 +13,7 @@ Module COMMON
     Public S_BANNER As Byte = 1          'if 0 Banner OFF else banner ON
     Public S_AUTO_BACKUP As Byte = 1     'if 0 Backup OFF else backup ON
     Public DATA_NUMBER As Integer = 0 'Indicates the number of registrations
+    Public Const DATA_FILE As String = "ARCHIVE.ELS" 'The saved accounts, in APP_PATH
     Public Const L_EN As Integer = 0
     Public Const L_IT As Integer = 1
     Public Const L_FR As Integer = 2

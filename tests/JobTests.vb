@@ -16,11 +16,18 @@ Public Class JobTests
         Return EasyLoginSaver.My.MyProject.Forms.Form9
     End Function
 
-    ' A new Form1, shown as the program shows it, with the given accounts typed in and added.
-    Private Shared Sub StartWith(ParamArray accounts As String()())
+    ' A new Form1, shown as the program shows it, so that it loads the saved accounts.
+    Private Shared Sub ShowNewForm1()
         EasyLoginSaver.My.MyProject.Forms.Form9 = Nothing
         EasyLoginSaver.My.MyProject.Forms.Form1 = Nothing
         Form1.Show()
+    End Sub
+
+    ' A new Form1 on an empty program folder, with the given accounts typed in and added.
+    Private Shared Sub StartWith(ParamArray accounts As String()())
+        APP_PATH = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & "/"
+        Directory.CreateDirectory(APP_PATH)
+        ShowNewForm1()
         For Each account In accounts
             Form1.TextBox1.Text = account(0)
             Form1.TextBox2.Text = account(1)
@@ -139,6 +146,22 @@ Public Class JobTests
         Assert.Contains("EASY LOGIN SAVER", text)
         Assert.Contains("mario", text)
         Assert.DoesNotContain("rossi", text)
+    End Sub
+
+    <Fact>
+    Public Sub Accounts_ComeBackEncryptedAfterARestart()
+        Dim accounts = {New String() {"Mail", "mario", "pàss", "m@x.it", "mail.it", "note1"}, New String() {"Bank", "rossi", "pw2", "", "bank.it", ""}}
+        StartWith(accounts)
+        Dim saved = File.ReadAllText(APP_PATH & DATA_FILE)
+        ShowNewForm1()
+        Assert.Equal({"Mail", "Bank"}, Form1.ListBox1.Items.Cast(Of String))
+        Assert.Equal(2, DATA_NUMBER)
+        For Each row As DataGridViewRow In Form1.DataGridView1.Rows
+            Assert.Equal(String.Join("|", accounts(row.Index)), String.Join("|", row.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value)))
+        Next
+        For Each field In accounts.SelectMany(Function(a) a).Where(Function(f) f <> "")
+            Assert.DoesNotContain(field, saved)
+        Next
     End Sub
 
     <Fact>
