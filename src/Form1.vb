@@ -4,6 +4,83 @@ Public Class Form1
     Public CR As String = vbCrLf
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The language follows the system's UI language; one the program lacks gives English.
+        Select Case Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName
+            Case "it"
+                S_LINGUA = L_IT
+            Case "fr"
+                S_LINGUA = L_FR
+            Case "es"
+                S_LINGUA = L_ES
+            Case "pt"
+                S_LINGUA = L_PT
+            Case "de"
+                S_LINGUA = L_DE
+            Case Else
+                S_LINGUA = L_EN
+        End Select
+        Select Case S_LINGUA
+            Case L_IT
+                Label1.Text = "Nome"
+                Label2.Text = "Nome utente"
+                Label3.Text = "Password"
+                Label4.Text = "E-mail"
+                Label5.Text = "Sito web"
+                Label6.Text = "Note"
+                ToolStripButton1.Text = "Aggiungi"
+                ToolStripButton6.Text = "Stampa"
+            Case L_FR
+                Label1.Text = "Nom"
+                Label2.Text = "Nom d'utilisateur"
+                Label3.Text = "Mot de passe"
+                Label4.Text = "E-mail"
+                Label5.Text = "Site web"
+                Label6.Text = "Notes"
+                ToolStripButton1.Text = "Ajouter"
+                ToolStripButton6.Text = "Imprimer"
+            Case L_ES
+                Label1.Text = "Nombre"
+                Label2.Text = "Nombre de usuario"
+                Label3.Text = "Contraseña"
+                Label4.Text = "Correo electrónico"
+                Label5.Text = "Sitio web"
+                Label6.Text = "Notas"
+                ToolStripButton1.Text = "Añadir"
+                ToolStripButton6.Text = "Imprimir"
+            Case L_PT
+                Label1.Text = "Nome"
+                Label2.Text = "Nome de usuário"
+                Label3.Text = "Senha"
+                Label4.Text = "E-mail"
+                Label5.Text = "Site"
+                Label6.Text = "Notas"
+                ToolStripButton1.Text = "Adicionar"
+                ToolStripButton6.Text = "Imprimir"
+            Case L_DE
+                Label1.Text = "Name"
+                Label2.Text = "Benutzername"
+                Label3.Text = "Passwort"
+                Label4.Text = "E-Mail"
+                Label5.Text = "Webseite"
+                Label6.Text = "Notizen"
+                ToolStripButton1.Text = "Hinzufügen"
+                ToolStripButton6.Text = "Drucken"
+            Case Else
+                Label1.Text = "Name"
+                Label2.Text = "User name"
+                Label3.Text = "Password"
+                Label4.Text = "E-mail"
+                Label5.Text = "Web site"
+                Label6.Text = "Notes"
+                ToolStripButton1.Text = "Add"
+                ToolStripButton6.Text = "Print"
+        End Select
+        DataGridView1.Columns(0).HeaderText = Label1.Text
+        DataGridView1.Columns(1).HeaderText = Label2.Text
+        DataGridView1.Columns(2).HeaderText = Label3.Text
+        DataGridView1.Columns(3).HeaderText = Label4.Text
+        DataGridView1.Columns(4).HeaderText = Label5.Text
+        DataGridView1.Columns(5).HeaderText = Label6.Text
         Call LOAD_DATA()
     End Sub
 

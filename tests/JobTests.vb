@@ -78,7 +78,6 @@ Public Class JobTests
         StartWithTwoAccounts()
         Form1.ToolStripButton6.PerformClick()
         Assert.False(Form1.Enabled)
-        Assert.Equal("Print", Form9.Text)
         Assert.Equal({"Mail", "Bank"}, Form9.CheckedListBox1.Items.Cast(Of String))
         Assert.Equal(Lines("EASY LOGIN SAVER", Sep, "Mail", "mario", "pw1", Sep), Form9.TextBox1.Text)
         Form9.CheckedListBox1.SetItemChecked(1, True)
@@ -162,6 +161,28 @@ Public Class JobTests
         For Each field In accounts.SelectMany(Function(a) a).Where(Function(f) f <> "")
             Assert.DoesNotContain(field, saved)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub Language_FollowsTheUiCulture()
+        Dim before = Threading.Thread.CurrentThread.CurrentUICulture
+        Try
+            Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("it-IT")
+            StartWith()
+            Form1.ToolStripButton6.PerformClick()
+            Assert.Equal("Nome utente", Form1.DataGridView1.Columns(1).HeaderText)
+            Assert.Equal("Stampa", Form9.Text)
+            Assert.Equal("Nome utente", Form9.CheckBox2.Text)
+            Assert.Equal("Seleziona/deseleziona tutto", Form9.CheckBox7.Text)
+            Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("ja-JP")
+            StartWith()
+            Form1.ToolStripButton6.PerformClick()
+            Assert.Equal("Print", Form9.Text)
+            Assert.Equal("User name", Form9.CheckBox2.Text)
+            Assert.Equal("Select/deselect all", Form9.CheckBox7.Text)
+        Finally
+            Threading.Thread.CurrentThread.CurrentUICulture = before
+        End Try
     End Sub
 
     <Fact>
