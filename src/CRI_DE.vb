@@ -17,7 +17,7 @@ Module CRI_DE
         Next I
         Dim W(LenS) As Long, B(LenS) As String
         For I = 0 To LenS - 1
-            W(I) = S + KK * Asc(C(I)) + I
+            W(I) = S + KK * AscW(C(I)) + I
             B(I) = Format(W(I), "0000")
         Next I
         Dim J As Integer
@@ -30,7 +30,7 @@ Module CRI_DE
         Next I
         Dim OUTPUT(2 * LenS) As Char
         For I = 0 To (2 * Len(Stringa) - 1)
-            OUTPUT(I) = Chr(64 + Val(nChar(I)))
+            OUTPUT(I) = ChrW(64 + Val(nChar(I)))
             DC = DC & OUTPUT(I)
         Next I
         If Stringa = vbNullChar Then CRI_DE_MESSAGE = "NULL" Else CRI_DE_MESSAGE = "OK"
@@ -56,12 +56,12 @@ Module CRI_DE
         Dim OUTPUT(CInt(N / 2)) As Char
         Try
             For I = 0 To N - 1
-                B(I) = Format(Asc(C(I)) - SHIFT, "00")
+                B(I) = Format(AscW(C(I)) - SHIFT, "00")
             Next
             For G = 0 To (P.GetUpperBound(0) - 1)
                 P(G) = B(J + 1) & B(J)
                 W(G) = ((Val(P(G)) - S - G) / KK)
-                OUTPUT(G) = Chr(W(G))
+                OUTPUT(G) = ChrW(W(G))
                 DC = DC & OUTPUT(G)
                 J = J + 2
             Next G

@@ -185,11 +185,20 @@ Public Class JobTests
         End Try
     End Sub
 
+    ' The saved file is read back at the next start, which may run under another language.
     <Fact>
-    Public Sub Cripta_RoundTripsAndHidesTheText()
-        Dim secret = CRIPTA("Pàssword è", "key")
-        Assert.DoesNotContain("ssword", secret)
-        Assert.Equal("Pàssword è", DECRIPTA(secret, "key"))
+    Public Sub Cripta_RoundTripsUnderAnyLanguageAndHidesTheText()
+        Dim before = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
+            Dim secret = CRIPTA("Mail pàss", "key")
+            Assert.DoesNotContain("ail", secret)
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ja-JP")
+            Assert.Equal("Mail pàss", DECRIPTA(secret, "key"))
+            Assert.Equal("Mail pàss", DECRIPTA(CRIPTA("Mail pàss", "key"), "key"))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = before
+        End Try
         Dim empty = CRIPTA("", "")
         Assert.Equal("NULL", CRI_DE_MESSAGE)
         Assert.Equal(vbNullChar, DECRIPTA(empty, ""))
