@@ -126,14 +126,16 @@ Public Class Form9
     End Sub
 
     ''' <summary>
-    ''' Runs before any page. It refreshes the text to the current checks and creates the font
-    ''' PrintPage needs, and EndPrint disposes that font.
+    ''' Runs before any page. It refreshes the text to the current checks into Testo, which
+    ''' PrintPage prints page by page, and creates the font PrintPage needs, and EndPrint
+    ''' disposes that font.
     ''' </summary>
     Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
-        Call Anteprima()
+        Testo = Anteprima()
         NuovoFont = New Font("Arial", 11, FontStyle.Regular, GraphicsUnit.Point)
         CustomFormat.LineAlignment = StringAlignment.Near
         CustomFormat.Alignment = StringAlignment.Near
+        CustomFormat.FormatFlags = StringFormatFlags.LineLimit
     End Sub
 
     ''' <summary>
@@ -149,9 +151,17 @@ Public Class Form9
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, _
         ByVal e As System.Drawing.Printing.PrintPageEventArgs) _
         Handles PrintDocument1.PrintPage
-        ' The whole text is drawn in one call inside the page margins, wrapping at the margin
-        ' width and starting top-left.
-        e.Graphics.DrawString(Anteprima(), NuovoFont, Brushes.Black, e.MarginBounds, CustomFormat)
+        ' The whole lines of Testo that fit inside the page margins are drawn, wrapping at the
+        ' margin width and starting top-left; the rest goes on the next page. The page is
+        ' measured and drawn in points (the margins come in hundredths of an inch), as only in
+        ' points does Mono's measure agree with what it draws.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        Dim Margini As New RectangleF(e.MarginBounds.X * 0.72, e.MarginBounds.Y * 0.72, e.MarginBounds.Width * 0.72, e.MarginBounds.Height * 0.72)
+        Dim Caratteri, Righe As Integer
+        e.Graphics.MeasureString(Testo, NuovoFont, Margini.Size, CustomFormat, Caratteri, Righe)
+        e.Graphics.DrawString(Testo, NuovoFont, Brushes.Black, Margini, CustomFormat)
+        Testo = Mid(Testo, Caratteri + 1)
+        e.HasMorePages = Testo <> ""
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -163,7 +173,6 @@ Public Class Form9
         End With
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
-            AddHandler PrintDocument1.PrintPage, AddressOf PrintDocument1_PrintPage
             PrintDocument1.Print()
         End If
     End Sub

@@ -125,11 +125,15 @@ Public Class JobTests
         Assert.Contains("mario", rtf)
     End Sub
 
-    ' Needs cupsd with a default cups-pdf queue, which writes to ~/PDF.
+    ' Needs cupsd with a default cups-pdf queue, which writes to ~/PDF. The checked accounts
+    ' fill more than one page.
     <Fact>
     Public Sub Print_PreviewReachesThePdfQueue()
-        StartWithTwoAccounts()
+        Dim more = Enumerable.Range(1, 30).Select(Function(i) New String() {"Acc" & i, "u" & i, "p" & i, "", "", ""})
+        StartWith({New String() {"Mail", "mario", "pw1", "", "", ""}, New String() {"Bank", "rossi", "pw2", "", "", ""}}.Concat(more).ToArray())
         Form1.ToolStripButton6.PerformClick()
+        Form9.CheckBox7.Checked = True
+        Form9.CheckedListBox1.SetItemChecked(1, False)
         Dim folder = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Directory.CreateDirectory(folder)
         Dim before = Directory.GetFiles(folder, "*.pdf").Length
@@ -145,6 +149,8 @@ Public Class JobTests
         Assert.Contains("EASY LOGIN SAVER", text)
         Assert.Contains("mario", text)
         Assert.DoesNotContain("rossi", text)
+        Assert.Contains("Acc30" & vbLf & "u30" & vbLf & "p30", text)
+        Assert.True(text.Split(vbFormFeed).Length > 3)
     End Sub
 
     <Fact>
