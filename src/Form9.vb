@@ -298,9 +298,10 @@ Public Class Form9
 
     ''' <summary>
     ''' With CheckOnClick, a click both selects the item and toggles its check, and the preview is
-    ''' refreshed here.
+    ''' refreshed here. The Space key toggles the check of the selected item with no selection
+    ''' change, so the preview is refreshed when the key is released too.
     ''' </summary>
-    Private Sub CheckedListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckedListBox1.SelectedIndexChanged
+    Private Sub CheckedListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckedListBox1.SelectedIndexChanged, CheckedListBox1.KeyUp
         Anteprima()
     End Sub
 

@@ -84,6 +84,11 @@ Public Class JobTests
         Form9.CheckedListBox1.SelectedIndex = 1
         Form9.CheckBox4.Checked = True
         Assert.Equal(Lines("EASY LOGIN SAVER", Sep, "Mail", "mario", "pw1", "m@x.it", Sep, "Bank", "rossi", "pw2", Sep), Form9.TextBox1.Text)
+        ' Space on the selected account unchecks it, as the keyboard does, with no selection change.
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        GetType(Control).GetMethod("OnKeyPress", flags).Invoke(Form9.CheckedListBox1, {New KeyPressEventArgs(" "c)})
+        GetType(Control).GetMethod("OnKeyUp", flags).Invoke(Form9.CheckedListBox1, {New KeyEventArgs(Keys.Space)})
+        Assert.Equal(Lines("EASY LOGIN SAVER", Sep, "Mail", "mario", "pw1", "m@x.it", Sep), Form9.TextBox1.Text)
         Form9.Close()
         Assert.True(Form1.Enabled)
     End Sub
