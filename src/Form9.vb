@@ -23,11 +23,10 @@ Public Class Form9
             ' check guards index 0.
             CheckedListBox1.SetItemChecked(0, True)
         End If
-        ' S_Lingua values: 0 English, 1 Italian, 2 French, 3 Spanish, 4 Portuguese, 5 German, and
-        ' anything else falls back to English. Field captions are copied from Form1 labels so they
-        ' match Form1's language.
-        Select Case S_Lingua
-            Case 0
+        ' Any other language falls back to English. Field captions are copied from Form1 labels so
+        ' they match Form1's language.
+        Select Case S_LINGUA
+            Case L_EN
                 Label1.Text = "Items to be printed."
                 Me.Text = Form1.ToolStripButton6.Text
                 CheckBox1.Text = Form1.Label1.Text
@@ -39,7 +38,7 @@ Public Class Form9
                 CheckBox7.Text = "Select/deselect all"
                 Button1.Text = "Print"
                 Label2.Text = "Export:"
-            Case 1
+            Case L_IT
                 Label1.Text = "Elementi da stampare."
                 Me.Text = Form1.ToolStripButton6.Text
                 CheckBox1.Text = Form1.Label1.Text
@@ -51,7 +50,7 @@ Public Class Form9
                 CheckBox7.Text = "Seleziona/deseleziona tutto"
                 Button1.Text = "Stampa"
                 Label2.Text = "Esporta:"
-            Case 2
+            Case L_FR
                 Label1.Text = "Éléments à imprimer."
                 Me.Text = Form1.ToolStripButton6.Text
                 CheckBox1.Text = Form1.Label1.Text
@@ -63,7 +62,7 @@ Public Class Form9
                 CheckBox7.Text = "Sélectionner/désélectionner tous"
                 Button1.Text = "Imprimer"
                 Label2.Text = "Export:"
-            Case 3
+            Case L_ES
                 Label1.Text = "Elementos que se imprimirán."
                 Me.Text = Form1.ToolStripButton6.Text
                 CheckBox1.Text = Form1.Label1.Text
@@ -75,7 +74,7 @@ Public Class Form9
                 CheckBox7.Text = "Seleccionar/deseleccionar todo"
                 Button1.Text = "Imprimir"
                 Label2.Text = "Exportar:"
-            Case 4
+            Case L_PT
                 Label1.Text = "Elementos a impressão."
                 Me.Text = Form1.ToolStripButton6.Text
                 CheckBox1.Text = Form1.Label1.Text
@@ -87,7 +86,7 @@ Public Class Form9
                 CheckBox7.Text = "Selecionar/desmarcar todos"
                 Button1.Text = "Imprimir"
                 Label2.Text = "Export:"
-            Case 5
+            Case L_DE
                 Label1.Text = "Elemente gedruckt werden soll."
                 Me.Text = Form1.ToolStripButton6.Text
                 CheckBox1.Text = Form1.Label1.Text
