@@ -28,10 +28,8 @@ Module CRI_DE
             nChar(J) = Right(B(I), 2)
             J = J + 2
         Next I
-        Dim OUTPUT(2 * LenS) As Char
         For I = 0 To (2 * Len(Stringa) - 1)
-            OUTPUT(I) = ChrW(64 + Val(nChar(I)))
-            DC = DC & OUTPUT(I)
+            DC = DC & ChrW(SHIFT + Val(nChar(I)))
         Next I
         If Stringa = vbNullChar Then CRI_DE_MESSAGE = "NULL" Else CRI_DE_MESSAGE = "OK"
         Return DC
@@ -53,7 +51,6 @@ Module CRI_DE
         Dim W(CInt(N / 2)) As Long, P(CInt(N / 2)) As String
         Dim J As Integer
         J = 0
-        Dim OUTPUT(CInt(N / 2)) As Char
         Try
             For I = 0 To N - 1
                 B(I) = Format(AscW(C(I)) - SHIFT, "00")
@@ -61,8 +58,7 @@ Module CRI_DE
             For G = 0 To (P.GetUpperBound(0) - 1)
                 P(G) = B(J + 1) & B(J)
                 W(G) = ((Val(P(G)) - S - G) / KK)
-                OUTPUT(G) = ChrW(W(G))
-                DC = DC & OUTPUT(G)
+                DC = DC & ChrW(W(G))
                 J = J + 2
             Next G
         Catch ex As Exception
