@@ -2,9 +2,9 @@ Imports System.IO
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' The program's jobs, driven through its own forms as Form1 and Form9 join them. The default
+' What the program does, driven through its own forms as Form1 and Form9 join them. The default
 ' form instances belong to the thread, so each test starts by disposing those it finds.
-Public Class JobTests
+Public Class EasyLoginSaverTests
 
     Private Shared ReadOnly Sep As String = "----------------------------"
 
